@@ -1,0 +1,31 @@
+Option Explicit On
+
+Imports System.IO 'needed for file access
+
+Public Class ByFile
+    Inherits System.ComponentModel.Component
+
+    Public Sub Save()
+
+
+    End Sub
+
+    ''' <summary>
+    ''' File.Delete does not treat a missing file as an error.
+    ''' </summary>
+    Public Sub Delete(ByVal sFilePath As String)
+        File.Delete(sFilePath)
+    End Sub
+
+    ''' <summary>
+    ''' Lists top-level files only; a missing folder throws.
+    ''' </summary>
+    Public Function GetAllFiles(ByVal sDirectoryPath As String) As String()
+        Dim s() As String
+        s = Directory.GetFiles(sDirectoryPath)
+
+        Return s
+    End Function
+
+
+End Class
