@@ -38,10 +38,10 @@ Module Common
         sRet = sRet & Microsoft.VisualBasic.Right(Year(Now), 1)
 
         'day
-        If Len(Trim(Day(Now))) = 1 Then
-            sRet = sRet & "0" & Day(Now)
+        If Len(Trim(Microsoft.VisualBasic.Day(Now))) = 1 Then
+            sRet = sRet & "0" & Microsoft.VisualBasic.Day(Now)
         Else
-            sRet = sRet & Day(Now)
+            sRet = sRet & Microsoft.VisualBasic.Day(Now)
         End If
 
         'month

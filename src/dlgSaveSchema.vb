@@ -16,10 +16,10 @@ Public Class dlgSaveSchema
         ' Anything but Inline counts as the XSD choice. Load checks Inline, so one option is
         ' always selected and Inline is the default.
         If RBInline.Checked Then
-            tSchemaType = EasyXMLEditorPro.SchemaType.ST_Include
+            tSchemaType = EasyXMLEditorPro.XMLSchemaType.Inline
             oXMLDB.bIncludeSchema = True
         Else
-            tSchemaType = EasyXMLEditorPro.SchemaType.ST_XSDFile
+            tSchemaType = EasyXMLEditorPro.XMLSchemaType.XSD
             ' In XSD mode the schema file is written as soon as the choice is confirmed.
             oXMLDB.SaveSchemaToXSD()
             oXMLDB.bIncludeSchema = False

@@ -352,10 +352,10 @@ Public Class frmDesign
             ' The chosen path is stored before any schema or data save runs. Cancelling the dialog
             ' leaves the path and bNewFile unchanged.
             oXMLDB.sXMLFile = o.FileName
-            If tSchemaType = eSchemaType.DatabaseSchema Then
+            If tSchemaType = XMLSchemaType.None Then
                 dlgSaveSchema.ShowDialog(Me)
             End If
-            If tSchemaType = eSchemaType.XSDFile Then
+            If tSchemaType = XMLSchemaType.XSD Then
                 oXMLDB.SaveSchemaToXSD()
             End If
             oXMLDB.Save()
@@ -643,7 +643,7 @@ Public Class frmDesign
         Catch ex As Exception
         End Try
         ' When DatabaseSchema is chosen, the schema dialog runs before the data is written.
-        If tSchemaType = eSchemaType.DatabaseSchema Then
+        If tSchemaType = XMLSchemaType.None Then
             dlgSaveSchema.ShowDialog(Me)
         End If
         Call SaveToXMLFile()
