@@ -68,9 +68,12 @@ Public Class frmDesign
         ' From here on, any runtime error skips to the next statement.
         On Error Resume Next
         ' Closing this form ends the application only when frmEdit is not visible, so switching to
-        ' Edit Mode keeps the program running.
-        If Not frmEdit.Visible Then
+        ' Edit Mode keeps the program running. Application.Exit raises FormClosing again, which
+        ' must not call it once more.
+        If Not frmEdit.Visible And e.CloseReason <> CloseReason.ApplicationExitCall Then
             Application.Exit()
+            ' A DoEvents after Exit would take the quit message from the program's loop.
+            Exit Sub
         End If
         msgSavingChanges.Visible = True
         Application.DoEvents()

@@ -102,9 +102,11 @@ Public Class frmEdit
         'Close This Form
         On Error Resume Next
         ' When the design form is hidden, this was the last visible form, so the application
-        ' exits.
-        If frmDesign.Visible = False Then
+        ' exits. Application.Exit raises FormClosing again, which must not call it once more.
+        If frmDesign.Visible = False And e.CloseReason <> CloseReason.ApplicationExitCall Then
             Application.Exit()
+            ' A DoEvents after Exit would take the quit message from the program's loop.
+            Exit Sub
         End If
 
         Me.msgSavingChanges.Visible = True
