@@ -528,7 +528,7 @@ Partial Class frmDesign
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(6, 13)
         Me.AutoSize = True
-        Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowOnly
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
         Me.ClientSize = New System.Drawing.Size(907, 473)
         Me.Controls.Add(Me.lnkPrivedor)

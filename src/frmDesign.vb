@@ -132,6 +132,8 @@ Public Class frmDesign
                 Call SaveTable()
             End If
         End If
+        ' Mono raises this event before it selects the new current row, which LoadTableSchema reads.
+        If Not dgTableList.CurrentRow Is Nothing Then dgTableList.ClearSelection() : dgTableList.CurrentRow.Selected = True
         Call LoadTableSchema()
     End Sub
 
@@ -443,6 +445,9 @@ Public Class frmDesign
             .Items.Add((System.TypeCode.UInt32).ToString)
             .Items.Add((System.TypeCode.UInt64).ToString)
         End With
+        ' The new-row placeholder is taken away while columns are added: Mono gives it no cell for
+        ' a new column, and sizing the columns over it then fails.
+        dgXMLData.AllowUserToAddRows = False
         dgXMLData.Columns.Add(dgvcmbDataType)
         dgXMLData.Columns(1).MinimumWidth = 100
         dgXMLData.AllowUserToResizeColumns = True
@@ -453,6 +458,7 @@ Public Class frmDesign
         dgvOld.Name = "OriginalName"
         dgvOld.HeaderText = "Orginal Name"
         dgXMLData.Columns.Add(dgvOld)
+        dgXMLData.AllowUserToAddRows = True
 
         dgXMLData.Enabled = False
         butNewTable.Enabled = dgXMLData.Enabled
@@ -486,8 +492,9 @@ Public Class frmDesign
             ' Tables are listed alphabetically rather than in DataSet order.
             dgTableList.Sort(dgTableList.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
             ' With no tables, row 0 does not exist. The exception lands in the empty Catch and the
-            ' list stays empty.
-            dgTableList.Rows.Item(0).Cells(0).Selected = True
+            ' list stays empty. Row 0 is made current, which selects it: under Mono, Selected alone
+            ' leaves the first added row current and selected too.
+            dgTableList.CurrentCell = dgTableList.Rows.Item(0).Cells(0)
 
         Catch ex As Exception
 
@@ -525,6 +532,9 @@ Public Class frmDesign
                 ' loaded. SaveTable compares it with the edited name to detect renames.
                 dgXMLData.Rows.Add(New Object() {oXMLDB.dsXMLDatabase.Tables(sTable).Columns.Item(i).ColumnName, ColumnInfo, oXMLDB.dsXMLDatabase.Tables(sTable).Columns.Item(i).ColumnName})
             Next
+            ' Mono fills a row's cells only after it has begun editing the first one, so that edit
+            ' is dropped; else it would write an empty name back.
+            dgXMLData.CancelEdit()
             ' Filling the grid does not count as a change, so the Save button, which serves as the
             ' unsaved-changes flag, is reset here.
             butSaveData.Enabled = False

@@ -149,7 +149,9 @@ Public Class frmEdit
         End If
 
         ' If the answer is No, the edits stay in the DataSet, but LoadTableSchema clears the save
-        ' flag, so nothing prompts about them again.
+        ' flag, so nothing prompts about them again. Mono raises this event before it selects the
+        ' new current row, which LoadTableSchema reads.
+        If Not Me.dgTableList.CurrentRow Is Nothing Then Me.dgTableList.ClearSelection() : Me.dgTableList.CurrentRow.Selected = True
         LoadTableSchema()
     End Sub
 
@@ -315,8 +317,9 @@ Public Class frmEdit
 
             Me.dgTableList.Sort(Me.dgTableList.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
             ' On an empty DataSet there is no row 0. The exception is swallowed and the list stays
-            ' empty.
-            Me.dgTableList.Rows(0).Cells(0).Selected = True
+            ' empty. Row 0 is made current, which selects it: under Mono, Selected alone leaves the
+            ' first added row current and selected too.
+            Me.dgTableList.CurrentCell = Me.dgTableList.Rows(0).Cells(0)
 
         Catch oException As Exception
             'Do nothing
@@ -338,9 +341,16 @@ Public Class frmEdit
             Dim sActiveTable As String = Me.dgTableList.SelectedRows(0).Cells(0).Value
 
             ' Binding to the whole DataSet with the table name as DataMember means grid edits
-            ' change the shared DataSet in memory. Nothing reaches the file until a save.
+            ' change the shared DataSet in memory. Nothing reaches the file until a save. The
+            ' new-row placeholder is taken away meanwhile: Mono gives it no cell for a new column,
+            ' and sizing the columns over it then fails.
+            Me.dgXMLData.AllowUserToAddRows = False
             Me.dgXMLData.DataSource = Common.oXMLDB.dsXMLDatabase
             Me.dgXMLData.DataMember = sActiveTable
+            Me.dgXMLData.AllowUserToAddRows = True
+            ' Mono keeps the editor of the cell that was current before, with its old value; that
+            ' edit is dropped so that leaving the cell does not write it into this table.
+            Me.dgXMLData.CancelEdit()
             ' A freshly bound table has no unsaved edits, so the flag is reset here.
             Me.butSaveData.Enabled = False
             Me.lblColumns.Text = sActiveTable.ToString()
