@@ -265,6 +265,7 @@ Private Sub InitializeComponent()
         'dgXMLData
         '
         Me.dgXMLData.AllowDrop = True
+        Me.dgXMLData.AllowUserToAddRows = False
         Me.dgXMLData.AllowUserToOrderColumns = True
         Me.dgXMLData.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _

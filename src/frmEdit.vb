@@ -341,13 +341,9 @@ Public Class frmEdit
             Dim sActiveTable As String = Me.dgTableList.SelectedRows(0).Cells(0).Value
 
             ' Binding to the whole DataSet with the table name as DataMember means grid edits
-            ' change the shared DataSet in memory. Nothing reaches the file until a save. The
-            ' new-row placeholder is taken away meanwhile: Mono gives it no cell for a new column,
-            ' and sizing the columns over it then fails.
-            Me.dgXMLData.AllowUserToAddRows = False
+            ' change the shared DataSet in memory. Nothing reaches the file until a save.
             Me.dgXMLData.DataSource = Common.oXMLDB.dsXMLDatabase
             Me.dgXMLData.DataMember = sActiveTable
-            Me.dgXMLData.AllowUserToAddRows = True
             ' Mono keeps the editor of the cell that was current before, with its old value; that
             ' edit is dropped so that leaving the cell does not write it into this table.
             Me.dgXMLData.CancelEdit()
@@ -474,9 +470,11 @@ Public Class frmEdit
         If Me.dgXMLData.Enabled = False Then Exit Sub
 
         With Me.dgXMLData
-            ' Editing starts in column 0 of the new-row placeholder. This needs at least one
-            ' column and a visible placeholder row.
-            .CurrentCell = .Item(0, .NewRowIndex)
+            ' Editing starts in column 0 of a new row at the end of the table. The grid has no
+            ' new-row placeholder: Mono breaks on one in a bound grid. This needs at least one
+            ' column.
+            Common.oXMLDB.dsXMLDatabase.Tables(.DataMember).Rows.Add()
+            .CurrentCell = .Item(0, .Rows.Count - 1)
             .CurrentRow.Selected = False
             ' False places the caret without selecting the cell's text.
             .BeginEdit(False) 'Begin In Cell Editing MOde
@@ -502,9 +500,12 @@ Public Class frmEdit
             Me.msgSavingChanges.Visible = True
             Application.DoEvents()
 
-            ' Removing a bound row deletes its DataRow from the table in memory. The file changes
-            ' only on save.
-            .Rows.Remove(.CurrentRow)
+            ' The row's DataRow is deleted from the table in memory, which takes the row out of the
+            ' grid; Mono's Rows.Remove would take it out of the grid alone. Mono then begins an
+            ' edit in the next row before its values are in place, which is dropped. The file
+            ' changes only on save.
+            CType(.CurrentRow.DataBoundItem, DataRowView).Delete()
+            .CancelEdit()
             Me.butSaveData.Enabled = True
 
             Me.msgSavingChanges.Visible = False
