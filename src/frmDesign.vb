@@ -336,6 +336,9 @@ Public Class frmDesign
         If bNewFile Then
             SaveAs()
         Else
+            ' As in SaveAs, a schema kept in NAME.xsd is written again, else the design is lost
+            ' when the file is read back.
+            If tSchemaType = XMLSchemaType.XSD Then oXMLDB.SaveSchemaToXSD()
             oXMLDB.Save()
             bNewFile = False
         End If
@@ -639,7 +642,7 @@ Public Class frmDesign
                     For i = 0 To dgXMLData.Rows.Count - 2
                         ' Rows with a blank OriginalName were added during this session and have
                         ' no existing column to rename.
-                        If dgXMLData.Rows(i).Cells("OriginalName").Value.ToString.Trim.Length > 0 Then
+                        If Trim(dgXMLData.Rows(i).Cells("OriginalName").Value).Length > 0 Then
                             ' The live column is renamed before CreateUpdatedTable runs so that
                             ' ImportRow can match the renamed column and carry its data across.
                             ' The comparison ignores letter case, so only a change beyond case
@@ -843,9 +846,10 @@ Public Class frmDesign
         If dgXMLData.Enabled = False Then Exit Sub
         If MsgBox("Are you sure you want to permantenly delete " & dgTableList.CurrentRow.Cells(0).Value & " ?.", MsgBoxStyle.Critical + vbYesNo, "Confirm Table Removal!!") = MsgBoxResult.Yes Then
             sTable = CStr(dgTableList.SelectedRows(0).Cells(0).Value)
-            ' The removal is written to the file at once rather than waiting for the Save button.
+            ' The removal is written to the file, and to NAME.xsd where the schema is kept, at once
+            ' rather than waiting for the Save button.
             oXMLDB.dsXMLDatabase.Tables.Remove(sTable)
-            oXMLDB.Save()
+            Call SaveToXMLFile()
             dgTableList.Rows.RemoveAt(dgTableList.SelectedRows(0).Index)
             Call LoadTableSchema()
         End If
