@@ -501,9 +501,10 @@ Public Class frmEdit
             Application.DoEvents()
 
             ' The row's DataRow is deleted from the table in memory, which takes the row out of the
-            ' grid; Mono's Rows.Remove would take it out of the grid alone. Mono then begins an
-            ' edit in the next row before its values are in place, which is dropped. The file
-            ' changes only on save.
+            ' grid; Mono's Rows.Remove would take it out of the grid alone. The open edit is
+            ' dropped first, else Mono writes it into the next row; so is the edit Mono then
+            ' begins there before its values are in place. The file changes only on save.
+            .CancelEdit()
             CType(.CurrentRow.DataBoundItem, DataRowView).Delete()
             .CancelEdit()
             Me.butSaveData.Enabled = True
