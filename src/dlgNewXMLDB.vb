@@ -25,6 +25,9 @@ Public Class dlgNewXMLDB
             Return
         End If
 
+        ' The new database starts with no tables and no schema yet, whatever file was open before.
+        oXMLDB = New xmlFile
+        tSchemaType = XMLSchemaType.None
         oXMLDB.dsXMLDatabase.DataSetName = txtXMLName.Text
         Call frmDesign.AddTable(txtTableName.Text)
         Me.Close()

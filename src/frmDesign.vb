@@ -300,10 +300,13 @@ Public Class frmDesign
 
         On Error Resume Next
         ' The grids are unbound before Rows.Clear, which throws on a data-bound DataGridView.
+        ' Mono writes an open edit back when a grid is bound again, which it does on a
+        ' DataMember of Nothing, or cleared; that would mark the closed table as changed.
         dgXMLData.DataSource = Nothing
-        dgXMLData.DataMember = Nothing
+        dgXMLData.DataMember = ""
         dgTableList.DataSource = Nothing
-        dgTableList.DataMember = Nothing
+        dgTableList.DataMember = ""
+        dgXMLData.CancelEdit()
         dgXMLData.Rows.Clear()
         dgTableList.Rows.Clear()
         ' dgXMLData.Enabled doubles as the "a file is open" flag. AddRow, RemoveRow, RowUp,

@@ -273,6 +273,9 @@ Public Class frmEdit
 
         'To Close a record, simply set all variables to Empty
 
+        ' Mono writes an open edit back when the grid is unbound, which would mark the closed
+        ' table as changed.
+        Me.dgXMLData.CancelEdit()
         Me.dgXMLData.DataSource = Nothing
         ' The grids are unbound before Rows.Clear, because clearing the rows of a bound
         ' DataGridView throws.
