@@ -2,11 +2,12 @@ Imports System.IO
 Imports EasyXMLEditorPro
 
 Public Class EditModeTests
-    ''' <summary>File > Open XML File in the main window, answering its file dialog.</summary>
+    ''' <summary>File > Open XML File in the main window, with no changes left from an earlier
+    ''' test, answering its file dialog.</summary>
     Private Function OpenInEditMode(ByVal sPath As String) As frmEdit
         Dim oForm As frmEdit = Forms.frmEdit
-        oForm.ShowEditMode()
-        oForm.CloseRecord()
+        If Not oForm.Visible Then oForm.ShowEditMode()
+        oForm.butSaveData.Enabled = False
         Answer(FilePath(sPath))
         oForm.OpenToolStripMenuItem.PerformClick()
         Return oForm
