@@ -2,6 +2,12 @@ Imports System.IO
 Imports EasyXMLEditorPro
 
 Public Class DesignModeTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StartAfresh()
+    End Sub
+
     ''' <summary>The Design window, shown as View > Design Mode shows it, with no changes left
     ''' from an earlier test.</summary>
     Private Function DesignWindow() As frmDesign

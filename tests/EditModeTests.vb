@@ -2,6 +2,12 @@ Imports System.IO
 Imports EasyXMLEditorPro
 
 Public Class EditModeTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StartAfresh()
+    End Sub
+
     ''' <summary>File > Open XML File in the main window, with no changes left from an earlier
     ''' test, answering its file dialog.</summary>
     Private Function OpenInEditMode(ByVal sPath As String) As frmEdit

@@ -1,6 +1,12 @@
 Imports EasyXMLEditorPro
 
 Public Class StartTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StartAfresh()
+    End Sub
+
     <Fact>
     Public Sub MainShowsTheSplashThenEditModeAndEndsWhenItCloses()
         Dim oSplash As Form = Nothing

@@ -13,6 +13,30 @@ Module UI
         Return Global.EasyXMLEditorPro.My.MyProject.Forms
     End Function
 
+    ''' <summary>
+    ''' Disposes every window a test left and puts the program's shared state back as it starts,
+    ''' so that each test begins where the program does.
+    ''' </summary>
+    Public Sub StartAfresh()
+        ' The windows shown, and the program's own windows that My.Forms keeps, hidden or not.
+        Dim oForms As New List(Of Form)(Application.OpenForms.Cast(Of Form))
+        For Each oField As Reflection.FieldInfo In Forms.GetType().GetFields()
+            If TypeOf oField.GetValue(Forms) Is Form Then oForms.Add(CType(oField.GetValue(Forms), Form))
+        Next
+        ' Owned dialogs go first: finalized later, they would reach back into their disposed owner.
+        For Each oForm As Form In oForms
+            For Each oOwned As Form In oForm.OwnedForms
+                oOwned.Dispose()
+            Next
+            oForm.Dispose()
+        Next
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        Common.oXMLDB = New xmlFile
+        Common.bNewFile = True
+        Common.tSchemaType = XMLSchemaType.None
+    End Sub
+
     Public Sub Pump(ByVal bDone As Func(Of Boolean), Optional ByVal iSeconds As Integer = 10)
         Dim dEnd As Date = Now.AddSeconds(iSeconds)
         Do Until bDone() OrElse Now > dEnd
