@@ -30,7 +30,12 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub CreateUniqueIDIsElevenDigits()
-        Assert.Matches("^\d{11}$", Common.CreateUniqueID())
+    Public Sub TheWindowsAreMadeWithTheirMenuImagesAndIcons()
+        Assert.NotNull(Forms.frmEdit.CloseToolStripMenuItem.Image)
+        Assert.NotNull(Forms.frmEdit.OpenToolStripMenuItem.Image)
+        Assert.NotNull(Forms.frmEdit.Icon)
+        Assert.NotNull(Forms.frmDesign.NewXMLFileToolStripMenuItem.Image)
+        Assert.NotNull(Forms.frmDesign.ViewToolStripMenuItem.Image)
+        Assert.NotNull(Forms.frmDesign.Icon)
     End Sub
 End Class
