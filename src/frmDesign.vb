@@ -661,7 +661,7 @@ Public Class frmDesign
 
         Catch ex As Exception
         End Try
-        ' When DatabaseSchema is chosen, the schema dialog runs before the data is written.
+        ' When the database has no schema kind yet, the schema dialog runs before the data is written.
         If tSchemaType = XMLSchemaType.None Then
             dlgSaveSchema.ShowDialog(Me)
         End If
