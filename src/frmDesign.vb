@@ -46,6 +46,9 @@ Public Class frmDesign
 
     Private Sub frmDesign_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         butSaveData.Enabled = False
+        ' Mono makes the form's BindingContext on first use and then binds every grid again, which
+        ' moves the table list's current cell; so it is made here, before any table is loaded.
+        Me.BindingContext = New BindingContext
         Call SetupDataGrid()
     End Sub
 
