@@ -8,12 +8,10 @@ Public Class DesignModeTests
         StartAfresh()
     End Sub
 
-    ''' <summary>The Design window, shown as View > Design Mode shows it, with no changes left
-    ''' from an earlier test.</summary>
+    ''' <summary>The Design window, shown as View > Design Mode shows it.</summary>
     Private Function DesignWindow() As frmDesign
         Dim oForm As frmDesign = Forms.frmDesign
         If Not oForm.Visible Then oForm.ShowDesignMode()
-        oForm.butSaveData.Enabled = False
         Return oForm
     End Function
 

@@ -8,12 +8,10 @@ Public Class EditModeTests
         StartAfresh()
     End Sub
 
-    ''' <summary>File > Open XML File in the main window, with no changes left from an earlier
-    ''' test, answering its file dialog.</summary>
+    ''' <summary>File > Open XML File in the main window, answering its file dialog.</summary>
     Private Function OpenInEditMode(ByVal sPath As String) As frmEdit
         Dim oForm As frmEdit = Forms.frmEdit
         If Not oForm.Visible Then oForm.ShowEditMode()
-        oForm.butSaveData.Enabled = False
         Answer(FilePath(sPath))
         oForm.OpenToolStripMenuItem.PerformClick()
         Return oForm

@@ -2,9 +2,8 @@ Imports System.IO
 Imports EasyXMLEditorPro
 
 ''' <summary>
-''' Drives the program's forms from the test's thread as a user would: runs the message loop
-''' until a condition holds, answers the next modal window the program opens, and copies the
-''' sample databases in Data/ to a folder of their own.
+''' Drives the program's forms from the test's thread as a user would: answers the next modal
+''' window the program opens, and copies the sample databases in Data/ to a folder of their own.
 ''' </summary>
 Module UI
     Private oAnswered As New List(Of Form)
@@ -37,14 +36,6 @@ Module UI
         Common.tSchemaType = XMLSchemaType.None
     End Sub
 
-    Public Sub Pump(ByVal bDone As Func(Of Boolean), Optional ByVal iSeconds As Integer = 10)
-        Dim dEnd As Date = Now.AddSeconds(iSeconds)
-        Do Until bDone() OrElse Now > dEnd
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     ''' <summary>
     ''' Runs oAnswer on the next modal window once it shows; the program's call that opened it
     ''' returns when oAnswer closes it.
@@ -63,7 +54,7 @@ Module UI
         oTimer.Start()
     End Sub
 
-    ''' <summary>Answers a message box, keeping its caption in sCaption.</summary>
+    ''' <summary>Answers a message box, adding its caption to oCaptions.</summary>
     Public Function Reply(ByVal eResult As DialogResult, Optional ByVal oCaptions As List(Of String) = Nothing) As Action(Of Form)
         Return Sub(f)
                    If oCaptions IsNot Nothing Then oCaptions.Add(f.Text)
