@@ -510,6 +510,8 @@ Public Class frmEdit
             .CancelEdit()
             CType(.CurrentRow.DataBoundItem, DataRowView).Delete()
             .CancelEdit()
+            ' Mono raises no SelectionChanged after the delete, so the row count is written here.
+            dgXMLData_SelectionChanged(Nothing, Nothing)
             Me.butSaveData.Enabled = True
 
             Me.msgSavingChanges.Visible = False

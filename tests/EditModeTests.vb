@@ -55,6 +55,7 @@ Public Class EditModeTests
         oGrid.Rows(0).Cells(1).Value = "Anne"
         oGrid.CurrentCell = oGrid.Item(0, 1)
         oForm.butRemoveRow.PerformClick()
+        Assert.Equal("Row 2 of 2", ControlText(oForm, "lblCount"))
         oForm.butSaveData.PerformClick()
 
         Assert.Contains("</xs:schema>", File.ReadAllText(sPath))
