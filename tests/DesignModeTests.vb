@@ -172,4 +172,43 @@ Public Class DesignModeTests
         Assert.Equal(1, oTables.Rows.Count)
         Assert.Null(ReadBack(sPath).Tables("Products"))
     End Sub
+
+    ''' <summary>
+    ''' Makes iRow current and raises the grid's RowValidating as .NET's grid does when the user
+    ''' leaves the row (Mono's never does); returns e.Cancel.
+    ''' </summary>
+    Private Function LeaveRow(ByVal oGrid As DataGridView, ByVal iRow As Integer, ByVal oCaptions As List(Of String)) As Boolean
+        oGrid.CurrentCell = oGrid.Item(0, iRow)
+        Dim e As New DataGridViewCellCancelEventArgs(0, iRow)
+        Using oAnswer As Timer = Answer(Reply(DialogResult.OK, oCaptions))
+            GetType(DataGridView).GetMethod("OnRowValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(oGrid, {e})
+        End Using
+        Return e.Cancel
+    End Function
+
+    <Fact>
+    Public Sub LeavingAColumnRowChecksItsTypeItsNameAndThatTheNameIsNew()
+        Dim oForm As frmDesign = OpenInDesignMode(Sample("shop.xml"))
+        Dim oGrid As DataGridView = Grid(oForm, "dgXMLData")
+        Dim oCaptions As New List(Of String)
+        Dim iRow As Integer = oGrid.Rows.Add("Email")
+
+        Assert.True(LeaveRow(oGrid, iRow, oCaptions))
+        Assert.Equal({"Data Type Needed!"}, oCaptions)
+
+        oCaptions.Clear()
+        oGrid.Rows(iRow).SetValues("name", "String")
+        Assert.True(LeaveRow(oGrid, iRow, oCaptions))
+        Assert.Equal({"Duplicate Entry Found!"}, oCaptions)
+
+        oCaptions.Clear()
+        oGrid.Rows(iRow).Cells(0).Value = Nothing
+        Assert.True(LeaveRow(oGrid, iRow, oCaptions))
+        Assert.Equal({"Column Name Needed!"}, oCaptions)
+
+        oCaptions.Clear()
+        oGrid.Rows(iRow).Cells(0).Value = "Email"
+        Assert.False(LeaveRow(oGrid, iRow, oCaptions))
+        Assert.Empty(oCaptions)
+    End Sub
 End Class

@@ -38,9 +38,9 @@ Module UI
 
     ''' <summary>
     ''' Runs oAnswer on the next modal window once it shows; the program's call that opened it
-    ''' returns when oAnswer closes it.
+    ''' returns when oAnswer closes it. Disposing the timer returned withdraws the answer.
     ''' </summary>
-    Public Sub Answer(ByVal oAnswer As Action(Of Form))
+    Public Function Answer(ByVal oAnswer As Action(Of Form)) As Timer
         ' A dialog the program shows again is the same form, hidden since it was last answered.
         oAnswered.RemoveAll(Function(f) Not f.Visible)
         Dim oTimer As New Timer With {.Interval = 50}
@@ -52,7 +52,8 @@ Module UI
                                     oAnswer(oDialog)
                                 End Sub
         oTimer.Start()
-    End Sub
+        Return oTimer
+    End Function
 
     ''' <summary>Answers a message box, adding its caption to oCaptions.</summary>
     Public Function Reply(ByVal eResult As DialogResult, Optional ByVal oCaptions As List(Of String) = Nothing) As Action(Of Form)
