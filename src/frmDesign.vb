@@ -164,7 +164,7 @@ Public Class frmDesign
                 ' "id" clash. Count - 2 leaves out the blank new row.
                 For i = 0 To dgXMLData.Rows.Count - 2
                     If i <> e.RowIndex Then
-                        If sNewCol.ToUpper = dgXMLData.Rows(i).Cells(0).Value.ToString.ToUpper Then
+                        If sNewCol.ToUpper = UCase(dgXMLData.Rows(i).Cells(0).Value) Then
                             MsgBox("You already have a column named " & sNewCol & " in the table.  Please assign a different name.", MsgBoxStyle.Information, "Duplicate Entry Found!")
                             e.Cancel = True
                             dgXMLData.CurrentRow.Cells(0).Selected = True
@@ -245,6 +245,8 @@ Public Class frmDesign
                 End If
             End If
         End If
+        ' The question has been answered, so FormClosing does not ask it again.
+        butSaveData.Enabled = False
         Application.Exit()
 
     End Sub
@@ -660,7 +662,15 @@ Public Class frmDesign
                 End Try
             End With
 
-            Call CreateUpdatedTable(sTable)
+            Try
+                Call CreateUpdatedTable(sTable)
+            Catch ex As Exception
+                ' A column with no data type or a repeated name stops the rebuild: nothing is
+                ' written and the changes stay unsaved.
+                msgSavingChanges.Visible = False
+                MsgBox("The table could not be saved. " & ex.Message, MsgBoxStyle.Critical, "Save Failed!")
+                Exit Sub
+            End Try
 
         Catch ex As Exception
         End Try
@@ -728,11 +738,12 @@ Public Class frmDesign
                 .Filter = "XML Files|*.xml"
                 .Title = "Select your XML Database"
 
-                .ShowDialog()
+                ' Cancelling leaves the form closed, rather than loading the name the dialog kept.
+                If .ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
                 If .FileName <> "" Then
                     ' A failed load returns before the form is set up for the new file.
-                    If Not oXMLDB.LoadXMLFile(.FileName) Then Exit Sub
+                    If Not oXMLDB.LoadXMLFile(.FileName) Then MsgBox("The file could not be opened as an XML Database.", MsgBoxStyle.Critical, "Unable to Open File!") : Exit Sub
                 Else
                     Exit Sub
                 End If
@@ -831,6 +842,8 @@ Public Class frmDesign
     Public Sub RowDown()
         Dim CurrRow As DataGridViewRow
         If dgXMLData.Enabled = False Then Exit Sub
+        ' The last real row cannot move down: nothing can be inserted after the blank new row.
+        If dgXMLData.CurrentRow.Index + 1 >= dgXMLData.NewRowIndex Then Exit Sub
         dgXMLData.CurrentRow.Selected = True
         CurrRow = dgXMLData.CurrentRow
         dgXMLData.Rows.RemoveAt(dgXMLData.CurrentRow.Index)
@@ -847,7 +860,8 @@ Public Class frmDesign
     ''' <remarks></remarks>
     Public Sub RemoveTable()
         Dim sTable As String
-        ' Under On Error Resume Next, each step runs even if an earlier one failed.
+        ' Under On Error Resume Next, each step runs even if an earlier one failed, up to the
+        ' removal from the DataSet, which stops the rest when it fails.
         On Error Resume Next
         If dgXMLData.Enabled = False Then Exit Sub
         If MsgBox("Are you sure you want to permantenly delete " & dgTableList.CurrentRow.Cells(0).Value & " ?.", MsgBoxStyle.Critical + vbYesNo, "Confirm Table Removal!!") = MsgBoxResult.Yes Then
@@ -855,6 +869,8 @@ Public Class frmDesign
             ' The removal is written to the file, and to NAME.xsd where the schema is kept, at once
             ' rather than waiting for the Save button.
             oXMLDB.dsXMLDatabase.Tables.Remove(sTable)
+            ' A table that a relation holds stays in the DataSet, so it stays in the file and the list.
+            If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Table Not Removed!") : Exit Sub
             Call SaveToXMLFile()
             dgTableList.Rows.RemoveAt(dgTableList.SelectedRows(0).Index)
             Call LoadTableSchema()

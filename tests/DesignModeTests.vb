@@ -108,6 +108,13 @@ Public Class DesignModeTests
         Dim sPath As String = Sample("shop.xml")
         Dim oForm As frmDesign = OpenInDesignMode(sPath)
         Dim oGrid As DataGridView = Grid(oForm, "dgXMLData")
+        Dim oCaptions As New List(Of String)
+
+        oGrid.Rows(1).Cells(0).Value = "CustomerID"
+        Answer(Reply(DialogResult.OK, oCaptions))
+        oForm.butSaveData.PerformClick()
+        Assert.Equal({"Save Failed!"}, oCaptions)
+        Assert.True(oForm.butSaveData.Enabled)
 
         oGrid.Rows(0).Cells(1).Value = "Int64"
         oGrid.Rows(1).Cells(0).Value = "FullName"
@@ -116,6 +123,9 @@ Public Class DesignModeTests
         oGrid.Rows.Add("Email", "String")
         oGrid.CurrentCell = oGrid.Item(0, 2)
         oForm.butRowUp.PerformClick()
+        oGrid.CurrentCell = oGrid.Item(0, 2)
+        oForm.butRowDown.PerformClick()
+        Assert.Equal("FullName", oGrid.Rows(2).Cells(0).Value)
         oForm.butSaveData.PerformClick()
 
         Dim oCustomers As DataTable = ReadBack(sPath).Tables("Customers")
