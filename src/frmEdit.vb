@@ -219,6 +219,8 @@ Public Class frmEdit
             End Select
         End If
 
+        ' The question has been answered, so FormClosing does not ask it again.
+        Me.butSaveData.Enabled = False
         Application.Exit()
     End Sub
 
@@ -388,6 +390,8 @@ Public Class frmEdit
             ' The path is set only when the dialog returns OK. Cancelling leaves both the path and
             ' the data unchanged.
             Common.oXMLDB.sXMLFile = dlgFile.FileName
+            ' The file has a path now, so the save below writes it rather than asking again.
+            Common.bNewFile = False
 
             SaveTable()
         End If
@@ -424,11 +428,13 @@ Public Class frmEdit
 
                 .Filter = "XML Files|*.xml"
                 .Title = "Select your XML Database"
-                .ShowDialog()
+                ' Cancelling leaves the form closed and the file new, rather than loading the name
+                ' the dialog kept.
+                If .ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
                 'Try Loading the File
                 If .FileName <> "" Then
-                    Common.oXMLDB.LoadXMLFile(.FileName)
+                    If Not Common.oXMLDB.LoadXMLFile(.FileName) Then MsgBox("The file could not be opened as an XML Database.", MsgBoxStyle.Critical, "Unable to Open File!")
                 End If
 
 

@@ -35,8 +35,14 @@ Public Class EditModeTests
     Public Sub OpeningAFileThatIsNotXmlLeavesTheFormEmpty()
         Dim sPath As String = Path.ChangeExtension(Sample("plain.xml"), ".bad.xml")
         File.WriteAllText(sPath, "this is not xml")
+        Dim oForm As frmEdit = Forms.frmEdit
+        oForm.ShowEditMode()
 
-        Dim oForm As frmEdit = OpenInEditMode(sPath)
+        Answer(Sub(f)
+                   Answer(Reply(DialogResult.OK))
+                   FilePath(sPath)(f)
+               End Sub)
+        oForm.OpenToolStripMenuItem.PerformClick()
 
         Assert.Equal(0, Grid(oForm, "dgTableList").Rows.Count)
         Assert.Equal("No XML Databases Found. Please OPEN or create a NEW XML Database.", ControlText(oForm, "lblTables"))
@@ -99,9 +105,12 @@ Public Class EditModeTests
 
     <Fact>
     Public Sub CloseEmptiesTheFormAndTheNextSaveAsksForAPath()
-        Dim oForm As frmEdit = OpenInEditMode(Sample("shop.xml"))
+        Dim sPath As String = Sample("shop.xml")
+        Dim oForm As frmEdit = OpenInEditMode(sPath)
 
         oForm.CloseToolStripMenuItem.PerformClick()
+        Answer(Reply(DialogResult.Cancel))
+        oForm.OpenToolStripMenuItem.PerformClick()
 
         Assert.Equal(0, Grid(oForm, "dgTableList").Rows.Count)
         Assert.Equal(0, Grid(oForm, "dgXMLData").Rows.Count)
@@ -109,6 +118,23 @@ Public Class EditModeTests
         Assert.Equal("No XML Databases Found. Please OPEN or create a NEW XML Database.", ControlText(oForm, "lblTables"))
         Assert.Equal("", Common.oXMLDB.sXMLFile)
         Assert.True(Common.bNewFile)
+
+        ' Design mode's Close keeps the database in memory, and Edit mode then shows it with no path.
+        oForm.DesignModeToolStripMenuItem.PerformClick()
+        Forms.frmDesign.CloseToolStripMenuItem.PerformClick()
+        Forms.frmDesign.EditModeToolStripMenuItem.PerformClick()
+        Dim sNewPath As String = Path.Combine(Path.GetDirectoryName(sPath), "saved.xml")
+        Dim oCaptions As New List(Of String)
+        Dim oAskedAgain As Timer = Nothing
+        Answer(Sub(f)
+                   oAskedAgain = Answer(Reply(DialogResult.Cancel, oCaptions))
+                   FilePath(sNewPath)(f)
+               End Sub)
+        Forms.frmEdit.SaveToolStripMenuItem.PerformClick()
+        oAskedAgain.Dispose()
+
+        Assert.Empty(oCaptions)
+        Assert.Equal(2, ReadBack(sNewPath).Tables.Count)
     End Sub
 
     <Fact>
