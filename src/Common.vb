@@ -33,43 +33,45 @@ Module Common
     Public Function CreateUniqueID() As String
         Dim sRet As String
         sRet = ""
+        ' The clock is read once, so every part comes from the same moment.
+        Dim dNow As Date = Now
 
         'year
-        sRet = sRet & Microsoft.VisualBasic.Right(Year(Now), 1)
+        sRet = sRet & Microsoft.VisualBasic.Right(Year(dNow), 1)
 
         'day
-        If Len(Trim(Microsoft.VisualBasic.Day(Now))) = 1 Then
-            sRet = sRet & "0" & Microsoft.VisualBasic.Day(Now)
+        If Len(Trim(Microsoft.VisualBasic.Day(dNow))) = 1 Then
+            sRet = sRet & "0" & Microsoft.VisualBasic.Day(dNow)
         Else
-            sRet = sRet & Microsoft.VisualBasic.Day(Now)
+            sRet = sRet & Microsoft.VisualBasic.Day(dNow)
         End If
 
         'month
-        If Len(Trim(Month(Now))) = 1 Then
-            sRet = sRet & "0" & Month(Now)
+        If Len(Trim(Month(dNow))) = 1 Then
+            sRet = sRet & "0" & Month(dNow)
         Else
-            sRet = sRet & Month(Now)
+            sRet = sRet & Month(dNow)
         End If
 
         'hour
-        If Len(Trim(Hour(Now))) = 1 Then
-            sRet = sRet & "0" & Hour(Now)
+        If Len(Trim(Hour(dNow))) = 1 Then
+            sRet = sRet & "0" & Hour(dNow)
         Else
-            sRet = sRet & Hour(Now)
+            sRet = sRet & Hour(dNow)
         End If
 
         'minute
-        If Len(Trim(Minute(Now))) = 1 Then
-            sRet = sRet & "0" & Minute(Now)
+        If Len(Trim(Minute(dNow))) = 1 Then
+            sRet = sRet & "0" & Minute(dNow)
         Else
-            sRet = sRet & Minute(Now)
+            sRet = sRet & Minute(dNow)
         End If
 
         'second
-        If Len(Trim(Second(Now))) = 1 Then
-            sRet = sRet & "0" & Second(Now)
+        If Len(Trim(Second(dNow))) = 1 Then
+            sRet = sRet & "0" & Second(dNow)
         Else
-            sRet = sRet & Second(Now)
+            sRet = sRet & Second(dNow)
         End If
 
         Return sRet

@@ -123,7 +123,8 @@ Public Class xmlFile
             Loop Until sLine Is Nothing
             sReader.Close()
         Catch ex As Exception
-
+            ' A read that fails still lets the file go.
+            sReader.Close()
         End Try
     End Sub
 End Class
