@@ -8,11 +8,17 @@ Public Class EditModeTests
         StartAfresh()
     End Sub
 
-    ''' <summary>File > Open XML File in the main window, answering its file dialog.</summary>
-    Private Function OpenInEditMode(ByVal sPath As String) As frmEdit
+    ''' <summary>
+    ''' File > Open XML File in the main window, answering its file dialog, then with oThen the
+    ''' window that the load opens.
+    ''' </summary>
+    Private Function OpenInEditMode(ByVal sPath As String, Optional ByVal oThen As Action(Of Form) = Nothing) As frmEdit
         Dim oForm As frmEdit = Forms.frmEdit
         If Not oForm.Visible Then oForm.ShowEditMode()
-        Answer(FilePath(sPath))
+        Answer(Sub(f)
+                   If oThen IsNot Nothing Then Answer(oThen)
+                   FilePath(sPath)(f)
+               End Sub)
         oForm.OpenToolStripMenuItem.PerformClick()
         Return oForm
     End Function
@@ -35,14 +41,8 @@ Public Class EditModeTests
     Public Sub OpeningAFileThatIsNotXmlLeavesTheFormEmpty()
         Dim sPath As String = Path.ChangeExtension(Sample("plain.xml"), ".bad.xml")
         File.WriteAllText(sPath, "this is not xml")
-        Dim oForm As frmEdit = Forms.frmEdit
-        oForm.ShowEditMode()
 
-        Answer(Sub(f)
-                   Answer(Reply(DialogResult.OK))
-                   FilePath(sPath)(f)
-               End Sub)
-        oForm.OpenToolStripMenuItem.PerformClick()
+        Dim oForm As frmEdit = OpenInEditMode(sPath, Reply(DialogResult.OK))
 
         Assert.Equal(0, Grid(oForm, "dgTableList").Rows.Count)
         Assert.Equal("No XML Databases Found. Please OPEN or create a NEW XML Database.", ControlText(oForm, "lblTables"))
