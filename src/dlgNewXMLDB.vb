@@ -5,7 +5,7 @@ Public Class dlgNewXMLDB
         Me.Close()
     End Sub
 
-    Private Sub dlgNewTable_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub dlgNewXMLDB_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         txtXMLName.Text = ""
         txtXMLName.Focus()
     End Sub

@@ -64,7 +64,7 @@ Public Class frmEdit
         End Try
     End Sub
 
-    Private Sub frmDesign_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Row buttons and the data grid stay off until a table is loaded; AddRow, RemoveRow and
         ' SaveTable all return early while the grid is disabled.
         Me.butSaveData.Enabled = False
@@ -81,7 +81,7 @@ Public Class frmEdit
         Me.lblTables.ForeColor = Color.Firebrick
     End Sub
 
-    Private Sub frmDesign_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmEdit_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' An enabled Save button is this form's only record of unsaved changes; every prompt to
         ' save checks it.
         If Me.butSaveData.Enabled Then
