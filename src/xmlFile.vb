@@ -80,7 +80,7 @@ Public Class xmlFile
         ' A fresh DataSet keeps the previous file's tables and schema from carrying over.
         dsXMLDatabase = New DataSet
         bIncludeSchema = False
-        tSchemaType = 0
+        tSchemaType = XMLSchemaType.None
         Try
             dsXMLDatabase.Tables.Clear()
         Catch ex As Exception
@@ -89,9 +89,9 @@ Public Class xmlFile
             If System.IO.File.Exists(sSchemaPath) = True Then
                 dsXMLDatabase.ReadXmlSchema(sSchemaPath)
                 dsXMLDatabase.GetXmlSchema()
-                ' tSchemaType ends up 0 for no schema, 1 for an inline schema, or 2 for a separate
-                ' .xsd file.
-                tSchemaType = 2
+                ' tSchemaType ends up None for no schema, Inline for an inline schema, or XSD for a
+                ' separate .xsd file.
+                tSchemaType = XMLSchemaType.XSD
             Else
                 InlineSchemaTest(sXMLFile)
             End If
@@ -113,10 +113,10 @@ Public Class xmlFile
                 sLine = sReader.ReadLine
                 If Not sLine Is Nothing Then
                     ' This is a plain, case-insensitive text search that only recognises the "xs:"
-                    ' prefix. A match sets tSchemaType to 1 and makes Save embed the schema again.
+                    ' prefix. A match sets tSchemaType to Inline and makes Save embed the schema again.
                     If InStr(sLine, "</xs:schema>", CompareMethod.Text) > 0 Then
                         bIncludeSchema = True
-                        tSchemaType = 1
+                        tSchemaType = XMLSchemaType.Inline
                         Exit Do
                     End If
                 End If
