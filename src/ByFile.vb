@@ -21,10 +21,7 @@ Public Class ByFile
     ''' Lists top-level files only; a missing folder throws.
     ''' </summary>
     Public Function GetAllFiles(ByVal sDirectoryPath As String) As String()
-        Dim s() As String
-        s = Directory.GetFiles(sDirectoryPath)
-
-        Return s
+        Return Directory.GetFiles(sDirectoryPath)
     End Function
 
 

@@ -117,7 +117,7 @@ Public Class frmDesign
     Private Sub dgXMLData_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgXMLData.CellEnter
         ' The blank new row has nothing to move or remove, and it is already where AddRow would
         ' go, so these buttons are disabled there.
-        butRowDown.Enabled = CBool(dgXMLData.CurrentRow.Index <> dgXMLData.NewRowIndex)
+        butRowDown.Enabled = dgXMLData.CurrentRow.Index <> dgXMLData.NewRowIndex
         butRowUp.Enabled = butRowDown.Enabled
         butRemoveRow.Enabled = butRowDown.Enabled
         butAddRow.Enabled = butRowDown.Enabled
@@ -387,7 +387,6 @@ Public Class frmDesign
     ''' <returns>True if table does not exist.  False if table exists.</returns>
     ''' <remarks></remarks>
     Public Function AddTable(ByVal sTableName As String) As Boolean
-        Dim bRet As Boolean = False
         Dim i As Integer
         ' Names are trimmed and compared ignoring case, so " orders " clashes with an existing
         ' "Orders". The function returns False on a clash.
@@ -395,7 +394,7 @@ Public Class frmDesign
         For i = 0 To dgTableList.Rows.Count - 1
             If sTableName.ToUpper = dgTableList.Rows(i).Cells(0).Value.ToString.ToUpper Then
                 MsgBox("You alread have a table named " & sTableName & "!", MsgBoxStyle.Information, "Table Already Exists!")
-                Return bRet
+                Return False
             End If
         Next
 
@@ -421,8 +420,7 @@ Public Class frmDesign
         lblFileName.Text = oXMLDB.sXMLFile
         dgXMLData.Enabled = True
         butRemoveRow.Enabled = True
-        bRet = True
-        Return bRet
+        Return True
     End Function
 
     ''' <summary>
@@ -549,7 +547,7 @@ Public Class frmDesign
             ' Filling the grid does not count as a change, so the Save button, which serves as the
             ' unsaved-changes flag, is reset here.
             butSaveData.Enabled = False
-            lblColumns.Text = "Columns in " & sTable.ToString
+            lblColumns.Text = "Columns in " & sTable
             bNewFile = False
 
         Catch ex As Exception
@@ -601,8 +599,7 @@ Public Class frmDesign
     ''' <returns>Always True.</returns>
     ''' <remarks></remarks>
     Public Function ValidateForm() As Boolean
-        Dim bRet As Boolean = True
-        Return bRet
+        Return True
     End Function
 
     ''' <summary>

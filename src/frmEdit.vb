@@ -131,7 +131,6 @@ Public Class frmEdit
         ' The new-row placeholder cannot be removed, so Remove is off there. Add follows Remove,
         ' so both are off on the placeholder.
         Me.butRemoveRow.Enabled = Not (Me.dgXMLData.CurrentRow.Index = Me.dgXMLData.NewRowIndex)
-        Me.butRemoveRow.Enabled = Me.butRemoveRow.Enabled
         Me.butAddRow.Enabled = Me.butRemoveRow.Enabled
     End Sub
 
@@ -399,9 +398,7 @@ Public Class frmEdit
     End Sub
 
     Public Function ValidateForm() As Boolean
-        Dim bResult As Boolean = True
-
-        Return (bResult)
+        Return True
     End Function
 
     Public Sub SaveTable()
