@@ -358,16 +358,16 @@ Public Class frmDesign
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub SaveAs()
-        Dim o As New SaveFileDialog
-        o.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
-        o.Filter = "XML File (*.XML)|*.xml"
+        Dim dlgFile As New SaveFileDialog
+        dlgFile.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
+        dlgFile.Filter = "XML File (*.XML)|*.xml"
         ' The suggested name comes from the DataSet name; for example, "Inventory" gives
         ' "Inventory.xml".
-        o.FileName = oXMLDB.dsXMLDatabase.DataSetName & ".xml"
-        If o.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+        dlgFile.FileName = oXMLDB.dsXMLDatabase.DataSetName & ".xml"
+        If dlgFile.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             ' The chosen path is stored before any schema or data save runs. Cancelling the dialog
             ' leaves the path and bNewFile unchanged.
-            oXMLDB.sXMLFile = o.FileName
+            oXMLDB.sXMLFile = dlgFile.FileName
             If tSchemaType = XMLSchemaType.None Then
                 dlgSaveSchema.ShowDialog(Me)
             End If
@@ -519,7 +519,7 @@ Public Class frmDesign
 
         Dim i As Integer
         Dim sTable As String
-        Dim ColumnInfo As String
+        Dim sDataType As String
         Dim sOldMsg As String
 
         sOldMsg = msgSavingChanges.Text
@@ -533,13 +533,13 @@ Public Class frmDesign
             ' leaves the column grid empty, while the controls below are still enabled.
             sTable = CStr(dgTableList.SelectedRows(0).Cells(0).Value)
             For i = 0 To oXMLDB.dsXMLDatabase.Tables(sTable).Columns.Count - 1
-                ColumnInfo = oXMLDB.dsXMLDatabase.Tables(sTable).Columns.Item(i).DataType.ToString
+                sDataType = oXMLDB.dsXMLDatabase.Tables(sTable).Columns.Item(i).DataType.ToString
                 ' "System.Int32" is shown as "Int32" so the text matches an item in the Data Type
                 ' combo list built by SetupDataGrid.
-                ColumnInfo = ColumnInfo.Replace("System.", "")
+                sDataType = sDataType.Replace("System.", "")
                 ' The third value fills the hidden OriginalName column with the name as it was
                 ' loaded. SaveTable compares it with the edited name to detect renames.
-                dgXMLData.Rows.Add(New Object() {oXMLDB.dsXMLDatabase.Tables(sTable).Columns.Item(i).ColumnName, ColumnInfo, oXMLDB.dsXMLDatabase.Tables(sTable).Columns.Item(i).ColumnName})
+                dgXMLData.Rows.Add(New Object() {oXMLDB.dsXMLDatabase.Tables(sTable).Columns.Item(i).ColumnName, sDataType, oXMLDB.dsXMLDatabase.Tables(sTable).Columns.Item(i).ColumnName})
             Next
             ' Mono fills a row's cells only after it has begun editing the first one, so that edit
             ' is dropped; else it would write an empty name back.
@@ -812,7 +812,7 @@ Public Class frmDesign
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub RowUp()
-        Dim CurrRow As DataGridViewRow
+        Dim RowAbove As DataGridViewRow
 
         If dgXMLData.Enabled = False Then Exit Sub
         ' The first row cannot move up, and the blank new row cannot move at all.
@@ -822,9 +822,9 @@ Public Class frmDesign
         ' The row above is taken out and put back after the current row. Removing it shifts the
         ' current row's index down by one. For example, with the current row at 3, row 2 is
         ' removed, the current row becomes 2, and the taken row is reinserted at 3.
-        CurrRow = dgXMLData.Rows(dgXMLData.CurrentRow.Index - 1)
+        RowAbove = dgXMLData.Rows(dgXMLData.CurrentRow.Index - 1)
         dgXMLData.Rows.RemoveAt(dgXMLData.CurrentRow.Index - 1)
-        dgXMLData.Rows.Insert(dgXMLData.CurrentRow.Index + 1, CurrRow)
+        dgXMLData.Rows.Insert(dgXMLData.CurrentRow.Index + 1, RowAbove)
         dgXMLData.CurrentRow.Selected = False
         dgXMLData.CurrentCell = dgXMLData.Item(0, dgXMLData.CurrentRow.Index)
         dgXMLData.Rows(dgXMLData.CurrentRow.Index).Selected = True
